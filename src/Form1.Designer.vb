@@ -233,7 +233,7 @@ Partial Class Form1
         AddRows(TabPage_Options, GroupBox_Controls, 6, 147, Label_FirSeconds, txt_FirSeconds, Label1, Label5)
         GroupBox_InOutSlots = New GroupBox With {.Text = "Input and output slots"}
         Label_SlotInput = New Label With {.Text = "Input slot"}
-        txt_SlotIn = New MyTextBox
+        txt_SlotIn = New MyTextBox With {.Text = "1"}
         Label_SlotOutput = New Label With {.Text = "Output slot"}
         txt_SlotOut = New MyTextBox
         AddRows(TabPage_Options, GroupBox_InOutSlots, 352, 6, Label_SlotInput, txt_SlotIn, Label_SlotOutput, txt_SlotOut)

@@ -77,4 +77,23 @@ Partial Public Class Form1
     Friend WithEvents Label_LogImagesTime As Label
     Friend WithEvents btn_SendImagesToFtp As MyButton
     Friend WithEvents btn_WebSettings As MyButton
+
+    Private Reader As CounterReader
+    Private MeasureCounts As Integer
+    Private MeasureSeconds As Integer
+
+    Private Sub StartMeasure(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load, ToolStripButton_StartMeasure.Click
+        Reader = New CounterReader(CInt(Val(txt_SlotIn.Text)), 500)
+        MeasureCounts = 0
+        MeasureSeconds = 0
+        Timer1sec.Stop()
+        Timer1sec.Start()
+    End Sub
+
+    Private Sub Timer1sec_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1sec.Tick
+        MeasureCounts += Reader.ReadDeltaCounts()
+        MeasureSeconds += 1
+        lbl_Counts.Text = MeasureCounts.ToString
+        lbl_TotalSeconds.Text = MeasureSeconds.ToString
+    End Sub
 End Class
