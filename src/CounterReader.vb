@@ -28,7 +28,7 @@ Public Class CounterReader
       If mNewValue < Limit1 And mOldValue > Limit2 Then D += Limit3
       ' Updated before the plausibility check, so a rejected jump becomes the new baseline.
       mOldValue = mNewValue
-      If D > 0 And D <= mMaxDelta Then mValue = D
+      If D > mValue And D - mValue <= mMaxDelta Then mValue = D
     End If
     Return mValue
   End Function

@@ -76,5 +76,9 @@ Public Class Tests
         Assert.Equal(30, Reader.ReadValue())
         WriteSlot(1005)
         Assert.Equal(35, Reader.ReadValue())
+        WriteSlot(1400)
+        Assert.Equal(430, Reader.ReadValue())
+        WriteSlot(1500)
+        Assert.Equal(530, Reader.ReadValue())
     End Sub
 End Class
