@@ -1,9 +1,9 @@
 ' COUNTER READERS
 Public Class CounterReader
 
-  Private Const Limit1 As Integer = 2 ^ 14
-  Private Const Limit2 As Integer = 3 * 2 ^ 14
-  Private Const Limit3 As Integer = 2 ^ 16
+  Private Const BottomQuarterEnd As Integer = 2 ^ 14
+  Private Const TopQuarterStart As Integer = 3 * 2 ^ 14
+  Private Const RawRange As Integer = 2 ^ 16
 
   Private mSlot As Integer
   Private mNewValue As Integer
@@ -23,9 +23,9 @@ Public Class CounterReader
       Dim D As Integer = mValue + mNewValue - mOldValue
       ' The raw total wraps at 65536, so a jump from the bottom quarter to the top quarter
       ' counts as a backward wrap: old 20, new 65500 gives -56.
-      If mNewValue > Limit2 And mOldValue < Limit1 Then D -= Limit3
+      If mNewValue > TopQuarterStart And mOldValue < BottomQuarterEnd Then D -= RawRange
       ' Forward wrap: old 65500, new 20 gives +56.
-      If mNewValue < Limit1 And mOldValue > Limit2 Then D += Limit3
+      If mNewValue < BottomQuarterEnd And mOldValue > TopQuarterStart Then D += RawRange
       ' Updated before the plausibility check, so a rejected jump becomes the new baseline.
       mOldValue = mNewValue
       If D > mValue And D - mValue <= mMaxDelta Then mValue = D
@@ -37,8 +37,8 @@ Public Class CounterReader
     mNewValue = CInt(Pribevel.Slots.ReadSlot_NoNan(mSlot))
     If mNewValue <> mOldValue Then
       Dim D As Integer = mValue + mNewValue - mOldValue
-      If mNewValue > Limit2 And mOldValue < Limit1 Then D -= Limit3
-      If mNewValue < Limit1 And mOldValue > Limit2 Then D += Limit3
+      If mNewValue > TopQuarterStart And mOldValue < BottomQuarterEnd Then D -= RawRange
+      If mNewValue < BottomQuarterEnd And mOldValue > TopQuarterStart Then D += RawRange
       mOldValue = mNewValue
       D -= mValue
       If D > 0 And D <= mMaxDelta Then
