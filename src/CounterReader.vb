@@ -42,9 +42,8 @@ Public Class CounterReader
       mOldValue = mNewValue
       D -= mValue
       If D > 0 And D <= mMaxDelta Then
-        Dim Delta As Integer = D
         mValue = D
-        Return CInt(Delta)
+        Return D
       End If
     End If
     ' Returns 0 when nothing plausible arrived.
