@@ -47,12 +47,12 @@ Public Class CounterReader
       End If
     End If
     ' Returns 0 when nothing plausible arrived.
-    Return Nothing
+    Return 0
   End Function
 
   Friend Sub Reset()
     mNewValue = CInt(Pribevel.Slots.ReadSlot_NoNan(mSlot))
     mOldValue = mNewValue
-    mValue = Nothing
+    mValue = 0
   End Sub
 End Class
